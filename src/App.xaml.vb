@@ -1,0 +1,3 @@
+Class Application
+    Inherits Windows.Application
+End Class
