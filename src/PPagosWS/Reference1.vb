@@ -919,4 +919,92 @@ Namespace PPagosWS
             MyBase.New
         End Sub
     End Class
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="balanceServiceResponse", WrapperNamespace:="http://prontipagos.ws.com", IsWrapped:=true)>  _
+    Public Class balanceServiceResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://prontipagos.ws.com", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As balanceTO
+    End Class
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="obtainCatalogProducts", WrapperNamespace:="http://prontipagos.ws.com", IsWrapped:=true)>  _
+    Public Class obtainCatalogProductsRequest
+    End Class
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="obtainCatalogProductsResponse", WrapperNamespace:="http://prontipagos.ws.com", IsWrapped:=true)>  _
+    Public Class obtainCatalogProductsResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://prontipagos.ws.com", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As responseCatalogProductTO
+    End Class
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="sellService", WrapperNamespace:="http://prontipagos.ws.com", IsWrapped:=true)>  _
+    Public Class sellServiceRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://prontipagos.ws.com", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public sku As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://prontipagos.ws.com", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public reference As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://prontipagos.ws.com", Order:=2),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public amount As Decimal
+    End Class
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="sellServiceResponse", WrapperNamespace:="http://prontipagos.ws.com", IsWrapped:=true)>  _
+    Public Class sellServiceResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://prontipagos.ws.com", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As transactionResponseDto
+    End Class
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="checkStatusService", WrapperNamespace:="http://prontipagos.ws.com", IsWrapped:=true)>  _
+    Public Class checkStatusServiceRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://prontipagos.ws.com", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public transactionId As String
+    End Class
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="checkStatusServiceResponse", WrapperNamespace:="http://prontipagos.ws.com", IsWrapped:=true)>  _
+    Public Class checkStatusServiceResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://prontipagos.ws.com", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As transactionResponseTO
+    End Class
 End Namespace

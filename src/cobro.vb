@@ -1,0 +1,3 @@
+Public Class cobro
+    Inherits Form
+End Class

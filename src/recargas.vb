@@ -1,0 +1,3 @@
+Public Class recargas
+    Inherits Form
+End Class
