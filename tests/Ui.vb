@@ -1,0 +1,77 @@
+' Test helper: runs a test's steps on one STA thread with a message loop, as the program runs, and
+' answers the modal windows (MsgBox, InputBox, the file dialog) that the steps open.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module Ui
+    Private ReadOnly respuestas As New Queue(Of String)
+    ' The texts of the message boxes shown, in order.
+    Public ReadOnly Mensajes As New List(Of String)
+
+    ' Next answers, in order: "Yes"/"No" for a Yes/No message box (OK boxes take none), the text
+    ' typed in an input box, or the file name for a file dialog ("" cancels it).
+    Public Sub Responder(ParamArray textos() As String)
+        For Each t In textos
+            respuestas.Enqueue(t)
+        Next
+    End Sub
+
+    Public Sub Run(pasos As Action)
+        Dim fallo As Exception = Nothing
+        Mensajes.Clear()
+        respuestas.Clear()
+        Dim hilo As New Threading.Thread(
+            Sub()
+                Dim reloj As New Timer With {.Interval = 50}
+                AddHandler reloj.Tick, AddressOf Contestar
+                reloj.Start()
+                Try
+                    pasos()
+                Catch ex As Exception
+                    fallo = ex
+                End Try
+                reloj.Stop()
+                For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                    f.Dispose()
+                Next
+            End Sub)
+        hilo.SetApartmentState(Threading.ApartmentState.STA)
+        hilo.Start()
+        hilo.Join()
+        If fallo IsNot Nothing Then Throw New Exception(fallo.Message & " | " & String.Join(" | ", Mensajes), fallo)
+    End Sub
+
+    ' Lets the form's timers and events run for a while.
+    Public Sub Esperar(ms As Integer)
+        Dim fin = Date.Now.AddMilliseconds(ms)
+        While Date.Now < fin
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    Private Sub Contestar(sender As Object, e As EventArgs)
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+            Dim botones = f.Controls.OfType(Of Button)().ToList()
+            Dim boton = Function(texto As String) botones.First(Function(b) b.Text = texto)
+            If f.GetType().Name = "MessageBoxForm" Then
+                Mensajes.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                If botones.Any(Function(b) b.Text = "Yes") Then
+                    boton(respuestas.Dequeue()).PerformClick()
+                Else
+                    f.DialogResult = DialogResult.OK
+                End If
+            ElseIf f.GetType().Name = "DialogForm" Then
+                Dim archivo = respuestas.Dequeue()
+                If archivo = "" Then
+                    boton("Cancel").PerformClick()
+                Else
+                    f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = archivo
+                    boton("Save").PerformClick()
+                End If
+            ElseIf botones.Any(Function(b) b.Text = "OK") Then
+                f.Controls.OfType(Of TextBox)().First().Text = respuestas.Dequeue()
+                boton("OK").PerformClick()
+            End If
+        Next
+    End Sub
+End Module
