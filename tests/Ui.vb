@@ -40,6 +40,31 @@ Public Module Ui
         If fallo IsNot Nothing Then Throw New Exception(fallo.Message & " | " & String.Join(" | ", Mensajes), fallo)
     End Sub
 
+    ' A fresh database where the program looks for it (beside the running executable): the
+    ' Access engine's stand-in makes it again from Database2.sql.
+    Public Sub BaseNueva()
+        Dim carpeta = Application.StartupPath
+        File.Delete(Path.Combine(carpeta, "Database2.accdb"))
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database2.sql"), Path.Combine(carpeta, "Database2.sql"), True)
+    End Sub
+
+    ' A key typed into a box (KeyPress), a key pressed (KeyDown) and a click, as the user makes them.
+    Public Sub Tecla(control As Control, tecla As Char)
+        Invocar(control, "OnKeyPress", New KeyPressEventArgs(tecla))
+    End Sub
+
+    Public Sub Pulsar(control As Control, tecla As Keys)
+        Invocar(control, "OnKeyDown", New KeyEventArgs(tecla))
+    End Sub
+
+    Public Sub Clic(control As Control)
+        Invocar(control, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Private Sub Invocar(control As Control, metodo As String, e As EventArgs)
+        GetType(Control).GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
     ' Lets the form's timers and events run for a while.
     Public Sub Esperar(ms As Integer)
         Dim fin = Date.Now.AddMilliseconds(ms)
