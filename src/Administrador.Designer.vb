@@ -471,6 +471,7 @@ Partial Class administrador
         Me.dgv_almacen_ing_alm.RowHeadersDefaultCellStyle = DataGridViewCellStyle6
         Me.dgv_almacen_ing_alm.RowHeadersVisible = False
         Me.dgv_almacen_ing_alm.RowHeadersWidth = 20
+        Me.dgv_almacen_ing_alm.RowTemplate.Height = 28
         Me.dgv_almacen_ing_alm.Size = New System.Drawing.Size(843, 404)
         Me.dgv_almacen_ing_alm.TabIndex = 0
         '
@@ -861,6 +862,7 @@ Partial Class administrador
         Me.DGV_CORTE_VENTAS.RowHeadersDefaultCellStyle = DataGridViewCellStyle11
         Me.DGV_CORTE_VENTAS.RowHeadersVisible = False
         Me.DGV_CORTE_VENTAS.RowHeadersWidth = 20
+        Me.DGV_CORTE_VENTAS.RowTemplate.Height = 28
         Me.DGV_CORTE_VENTAS.Size = New System.Drawing.Size(871, 189)
         Me.DGV_CORTE_VENTAS.TabIndex = 29
         '
@@ -904,6 +906,7 @@ Partial Class administrador
         Me.DGV_CORTE_COMPRAS.RowHeadersDefaultCellStyle = DataGridViewCellStyle12
         Me.DGV_CORTE_COMPRAS.RowHeadersVisible = False
         Me.DGV_CORTE_COMPRAS.RowHeadersWidth = 20
+        Me.DGV_CORTE_COMPRAS.RowTemplate.Height = 28
         Me.DGV_CORTE_COMPRAS.Size = New System.Drawing.Size(871, 189)
         Me.DGV_CORTE_COMPRAS.TabIndex = 27
         '
@@ -993,6 +996,7 @@ Partial Class administrador
         Me.dgv_Provedores.RowHeadersDefaultCellStyle = DataGridViewCellStyle3
         Me.dgv_Provedores.RowHeadersVisible = False
         Me.dgv_Provedores.RowHeadersWidth = 20
+        Me.dgv_Provedores.RowTemplate.Height = 28
         Me.dgv_Provedores.Size = New System.Drawing.Size(910, 337)
         Me.dgv_Provedores.TabIndex = 1
         '
