@@ -34,18 +34,20 @@ Public Class LicenciaTests
 
     <Fact>
     Public Sub LicenceScreenShowsTheIdCopiesItAndRefusesWrongKeys()
+        File.Delete("claves_guardadas.txt")
         Ui.Run(Sub()
                    Module1.LicenciaCaducada = False
                    Dim fin = Date.Now.AddDays(-2)
                    Global.Proyecto_Abarrotes_Recreacion.My.MySettings.Default.prueba = fin
                    Dim frm As New licencia
                    frm.Show()
-                   Dim id = String.Concat(My.Computer.Name.GetHashCode().ToString().Select(Function(c) AscW(c).ToString("X2")))
+                   Dim hexadecimal = Function(texto As String) String.Concat(texto.Select(Function(c) AscW(c).ToString("X2")))
+                   Dim id = hexadecimal(My.Computer.Name.GetHashCode().ToString())
                    Assert.Equal(id, frm.lbl_id_unico.Text)
                    Assert.Equal(fin.ToString(), frm.lbl_lic.Text)
                    frm.btn_copiar.PerformClick()
                    Assert.Equal(id, Clipboard.GetText())
-                   Dim otraMaquina = String.Concat("SEPLAC-01/01/2026-01/01/2027--1234567890".Select(Function(c) AscW(c).ToString("X2")))
+                   Dim otraMaquina = hexadecimal("SEPLAC-01/01/2026-01/01/2027-" & hexadecimal("-1234567890"))
                    Assert.Equal(102, otraMaquina.Length)
                    For Each clave In {"XYZ", otraMaquina}
                        frm.txt_serial.Text = clave
