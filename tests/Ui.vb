@@ -48,7 +48,8 @@ Public Module Ui
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database2.sql"), Path.Combine(carpeta, "Database2.sql"), True)
     End Sub
 
-    ' A key typed into a box (KeyPress), a key pressed (KeyDown) and a click, as the user makes them.
+    ' A key typed into a box (KeyPress), a key pressed (KeyDown), a click, or any other event (its
+    ' On... method), as the user makes them.
     Public Sub Tecla(control As Control, tecla As Char)
         Invocar(control, "OnKeyPress", New KeyPressEventArgs(tecla))
     End Sub
@@ -61,7 +62,7 @@ Public Module Ui
         Invocar(control, "OnClick", EventArgs.Empty)
     End Sub
 
-    Private Sub Invocar(control As Control, metodo As String, e As EventArgs)
+    Public Sub Invocar(control As Control, metodo As String, e As EventArgs)
         GetType(Control).GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
