@@ -63,7 +63,7 @@ Public Module Ui
     End Sub
 
     Public Sub Invocar(control As Control, metodo As String, e As EventArgs)
-        GetType(Control).GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+        control.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
     ' Lets the form's timers and events run for a while.
