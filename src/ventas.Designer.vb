@@ -456,7 +456,6 @@ Partial Class ventas
         '
         'Timer1
         '
-        Me.Timer1.Enabled = True
         '
         'Timer2
         '
