@@ -1,0 +1,31 @@
+Public Class ExportarTests
+    <Fact>
+    Public Sub ExportsTheDaysSalesAsAPdfTable()
+        Ui.BaseNueva()
+        Dim archivo = Path.Combine(Path.GetTempPath(), "corte_prueba.pdf")
+        File.Delete(archivo)
+        Ui.Run(Sub()
+                   Module1.LicenciaCaducada = False
+                   Dim adm As New administrador
+                   Dim venta As Object = Activator.CreateInstance(adm.conexion.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"), "INSERT INTO ven (producto, precio, FECHA, FOLIO, codigo, cant) VALUES (?, ?, ?, 4, ?, ?)", adm.conexion)
+                   adm.conexion.Open()
+                   For Each fila In {({"LECHE", "25", "7501", "2"}), ({"ARROZ", "30", "7502", "1.5"})}
+                       venta.Parameters.Clear()
+                       For Each valor In {fila(0), fila(1), Date.Now.ToString("dd/MM/yyyy"), fila(2), fila(3)}
+                           venta.Parameters.AddWithValue("?", valor)
+                       Next
+                       venta.ExecuteNonQuery()
+                   Next
+                   adm.conexion.Close()
+                   adm.Show()
+                   Ui.Responder("", archivo)
+                   Ui.Clic(adm.PictureBox1)
+                   Ui.Clic(adm.PictureBox1)
+                   Assert.Equal({"SE CANCELO LA OPERACIÓN", "SE GUARDO CORRECTAMENTE"}, Ui.Mensajes)
+               End Sub)
+        Using pdf = UglyToad.PdfPig.PdfDocument.Open(archivo)
+            Dim texto = String.Join(" ", pdf.GetPage(1).GetWords().Select(Function(w) w.Text))
+            Assert.Equal("CORTE DE CAJA FECHA: " & Date.Now.ToString("dd/MM/yyyy") & " TOTAL VENDIDO: $95 ID CODIGO PRODUCTO PRECIO CANT. FOLIO 1 7501 LECHE 25 2 4 2 7502 ARROZ 30 1.5 4", texto)
+        End Using
+    End Sub
+End Class
