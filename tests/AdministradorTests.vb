@@ -26,22 +26,9 @@ Public Class AdministradorTests
         Return dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value).Trim()).ToArray()).ToList()
     End Function
 
-    ' SQL run through the program's own OleDb classes, on the form's connection.
-    Private Shared Sub Ejecutar(frm As administrador, sql As String, ParamArray valores() As Object)
-        Dim comando As Object = frm.conexion.GetType().Assembly.CreateInstance("System.Data.OleDb.OleDbCommand")
-        comando.CommandText = sql
-        comando.Connection = frm.conexion
-        For Each v In valores
-            comando.Parameters.AddWithValue("?", v)
-        Next
-        frm.conexion.Open()
-        comando.ExecuteNonQuery()
-        frm.conexion.Close()
-    End Sub
-
     ' A sale stored as the sales screen stores it: a ven row with the day and a folio.
-    Private Shared Sub Vender(frm As administrador, codigo As String, producto As String, precio As String, cant As Integer, fecha As String)
-        Ejecutar(frm, "INSERT INTO ven (descripcion, producto, precio, FECHA, FOLIO, codigo, cant) VALUES ('',?,?,?,1,?,?)", producto, precio, fecha, codigo, cant)
+    Private Shared Sub Vender(codigo As String, producto As String, precio As String, cant As Integer, fecha As String)
+        Ui.Sql("INSERT INTO ven (descripcion, producto, precio, FECHA, FOLIO, codigo, cant) VALUES ('',?,?,?,1,?,?)", producto, precio, fecha, codigo, cant)
     End Sub
 
     ' ADMINISTRADOR as the admin password opens it.
@@ -212,13 +199,13 @@ Public Class AdministradorTests
                    Module1.LicenciaCaducada = False
                    Dim frm As New administrador
                    Dim ayer = Date.Today.AddDays(-1)
-                   Vender(frm, "750", "REFRESCO", "12.5", 3, Hoy)
-                   Vender(frm, "751", "GALLETAS", "8", 2, Hoy)
-                   Vender(frm, "752", "JABON", "20", 1, ayer.ToString("dd/MM/yyyy"))
+                   Vender("750", "REFRESCO", "12.5", 3, Hoy)
+                   Vender("751", "GALLETAS", "8", 2, Hoy)
+                   Vender("752", "JABON", "20", 1, ayer.ToString("dd/MM/yyyy"))
                    Dim compra = "INSERT INTO COMPRAS (PRODUCTO, PRECIO, FECHA, CODIGO, CANTCOMPRA) VALUES (?,?,?,?,?)"
-                   Ejecutar(frm, compra, "REFRESCO", "11", Hoy, "750", "10")
-                   Ejecutar(frm, compra, "GALLETAS", "2.5", Hoy, "751", "3")
-                   Ejecutar(frm, compra, "JABON", "7", ayer.ToString("dd/MM/yyyy"), "752", "4")
+                   Ui.Sql(compra, "REFRESCO", "11", Hoy, "750", "10")
+                   Ui.Sql(compra, "GALLETAS", "2.5", Hoy, "751", "3")
+                   Ui.Sql(compra, "JABON", "7", ayer.ToString("dd/MM/yyyy"), "752", "4")
                    frm.Show()
                    frm.TabControl1.SelectedTab = frm.TabPage2
                    Dim corte = Function() {frm.lb_Ventas.Text, frm.lb_Compras.Text, String.Join(",", Filas(frm.DGV_CORTE_VENTAS).Select(Function(f) f(2))), String.Join(",", Filas(frm.DGV_CORTE_COMPRAS).Select(Function(f) f(0)))}
@@ -239,8 +226,8 @@ Public Class AdministradorTests
         Ui.Run(Sub()
                    Module1.LicenciaCaducada = False
                    Dim frm As New administrador
-                   Vender(frm, "750", "REFRESCO", "12.5", 2, Hoy)
-                   Vender(frm, "751", "GALLETAS", "8", 3, Hoy)
+                   Vender("750", "REFRESCO", "12.5", 2, Hoy)
+                   Vender("751", "GALLETAS", "8", 3, Hoy)
                    frm.Show()
                    Agregar(frm, "750", "REFRESCO", "15", "10", "5", "NA")
                    frm.TabControl1.SelectedTab = frm.TabPage2

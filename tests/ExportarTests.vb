@@ -7,16 +7,9 @@ Public Class ExportarTests
         Ui.Run(Sub()
                    Module1.LicenciaCaducada = False
                    Dim adm As New administrador
-                   Dim venta As Object = Activator.CreateInstance(adm.conexion.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"), "INSERT INTO ven (producto, precio, FECHA, FOLIO, codigo, cant) VALUES (?, ?, ?, 4, ?, ?)", adm.conexion)
-                   adm.conexion.Open()
                    For Each fila In {({"LECHE", "25", "7501", "2"}), ({"ARROZ", "30", "7502", "1.5"})}
-                       venta.Parameters.Clear()
-                       For Each valor In {fila(0), fila(1), Date.Now.ToString("dd/MM/yyyy"), fila(2), fila(3)}
-                           venta.Parameters.AddWithValue("?", valor)
-                       Next
-                       venta.ExecuteNonQuery()
+                       Ui.Sql("INSERT INTO ven (producto, precio, FECHA, FOLIO, codigo, cant) VALUES (?, ?, ?, 4, ?, ?)", fila(0), fila(1), Date.Now.ToString("dd/MM/yyyy"), fila(2), fila(3))
                    Next
-                   adm.conexion.Close()
                    adm.Show()
                    Ui.Responder("", archivo)
                    Ui.Clic(adm.PictureBox1)

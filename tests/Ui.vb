@@ -48,6 +48,25 @@ Public Module Ui
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database2.sql"), Path.Combine(carpeta, "Database2.sql"), True)
     End Sub
 
+    ' The program's own OleDb classes (the Access engine's stand-in, whose names System.Data's share)
+    ' on the database beside the program, and SQL run through them with "?" values.
+    Public ReadOnly Base As String = "Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & Application.StartupPath & "\Database2.accdb"
+
+    Public Function OleDb(clase As String, ParamArray argumentos() As Object) As Object
+        Return Activator.CreateInstance(GetType(ventas).Assembly.GetType("System.Data.OleDb." & clase), argumentos)
+    End Function
+
+    Public Sub Sql(texto As String, ParamArray valores() As Object)
+        Dim conexion = OleDb("OleDbConnection", Base)
+        Dim comando = OleDb("OleDbCommand", texto, conexion)
+        For Each valor In valores
+            comando.Parameters.AddWithValue("?", valor)
+        Next
+        conexion.Open()
+        comando.ExecuteNonQuery()
+        conexion.Close()
+    End Sub
+
     ' A key typed into a box (KeyPress), a key pressed (KeyDown), a click, or any other event (its
     ' On... method), as the user makes them.
     Public Sub Tecla(control As Control, tecla As Char)

@@ -1,32 +1,18 @@
 ' The sales screen (ventas) with its payment window (cobro), driven as the cashier drives them.
 Public Class VentasTests
-    Private ReadOnly base As String = "Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & Application.StartupPath & "\Database2.accdb"
-
-    ' The program's own OleDb classes (the Access engine's stand-in), whose names System.Data's share.
-    Private Function OleDb(clase As String, ParamArray argumentos() As Object) As Object
-        Return Activator.CreateInstance(GetType(ventas).Assembly.GetType("System.Data.OleDb." & clase), argumentos)
-    End Function
-
     ' A product sold by the piece and one sold by the kilo in the store; and no payment left
     ' waiting from an earlier test.
     Private Sub Productos()
         Module1.verificacion = False
-        Dim conexion = OleDb("OleDbConnection", base)
-        conexion.Open()
         For Each p In {({"750", "REFRESCO", "COLA 600ML", "15.50", "3", "PIEZA"}), ({"200", "QUESO", "FRESCO", "120", "10", "KILO"})}
-            Dim alta = OleDb("OleDbCommand", "INSERT INTO ALMACEN (CODIGO, PRODUCTO, DESCRIPCION, PRECIO, CANTIDAD, FORMA) VALUES (?,?,?,?,?,?)", conexion)
-            For Each valor In p
-                alta.Parameters.AddWithValue("?", valor)
-            Next
-            alta.ExecuteNonQuery()
+            Ui.Sql("INSERT INTO ALMACEN (CODIGO, PRODUCTO, DESCRIPCION, PRECIO, CANTIDAD, FORMA) VALUES (?,?,?,?,?,?)", p)
         Next
-        conexion.Close()
     End Sub
 
     ' The rows of a query, each as its values joined by "|".
     Private Function Filas(sql As String) As String()
         Dim tabla As New Data.DataTable
-        OleDb("OleDbDataAdapter", sql, OleDb("OleDbConnection", base)).Fill(tabla)
+        Ui.OleDb("OleDbDataAdapter", sql, Ui.OleDb("OleDbConnection", Ui.Base)).Fill(tabla)
         Return tabla.Rows.Cast(Of Data.DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
     End Function
 
