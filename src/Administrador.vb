@@ -106,7 +106,7 @@ Public Class administrador
                 tb_precio_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("PRECIO")
                 tb_producto_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("PRODUCTO")
                 tb_descripcion_adm.Text = tabla.Tables("ALMACEN").Rows(0).Item("DESCRIPCION")
-                tb_cantidad_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("CANTIDAD")
+                tb_cantidad_ing_alm.Text = ""
 
                 ' CADUCIDAD is text holding either "NA" or a date. Any other value must convert to
                 ' Date.
@@ -114,6 +114,7 @@ Public Class administrador
                     chkbox_na.Checked = True
                     dtp_caducidad.Enabled = False
                 Else
+                    chkbox_na.Checked = False
                     dtp_caducidad.Value = tabla.Tables("ALMACEN").Rows(0).Item("CADUCIDAD")
                 End If
 
@@ -374,11 +375,12 @@ Public Class administrador
             tb_precio_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("PRECIO")
             tb_producto_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("PRODUCTO")
             tb_descripcion_adm.Text = tabla.Tables("ALMACEN").Rows(0).Item("DESCRIPCION")
-            tb_cantidad_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("CANTIDAD")
+            tb_cantidad_ing_alm.Text = ""
             If tabla.Tables("ALMACEN").Rows(0).Item("CADUCIDAD") = "NA" Then
                 chkbox_na.Checked = True
                 dtp_caducidad.Enabled = False
             Else
+                chkbox_na.Checked = False
                 dtp_caducidad.Value = tabla.Tables("ALMACEN").Rows(0).Item("CADUCIDAD")
             End If
 
@@ -395,8 +397,8 @@ Public Class administrador
 
     ''' <summary>
     ''' The quantity box is an amount to add, not a new total. For example, stock 10 plus 5 typed
-    ''' gives 15. Only the add path writes to COMPRAS, so restocks made here do not appear in the
-    ''' day's purchases.
+    ''' gives 15. The look-ups leave it empty, and an empty box adds nothing. Only the add path
+    ''' writes to COMPRAS, so restocks made here do not appear in the day's purchases.
     ''' </summary>
     Private Sub btm_actualizar_adm_alm_Click(sender As Object, e As EventArgs) Handles btm_actualizar_adm_alm.Click
         If tb_codigo_ing_alm.Text = "" Then
@@ -437,14 +439,14 @@ Public Class administrador
         comandos.Parameters.Clear()
         comandos.CommandText = "UPDATE ALMACEN SET PRODUCTO = ?, CANTIDAD = ?, DESCRIPCION = ?, PRECIO = ?, CADUCIDAD = ?, FORMA = ?, COMPRA = ?, GANANCIA = ?, PROVEDOR = ?, LIMITE = ? WHERE CODIGO = ?;"
         comandos.Parameters.AddWithValue("@producto", tb_producto_ing_alm.Text)
-        comandos.Parameters.AddWithValue("@cantidad", CStr(CInt(tb_cantidad_ing_alm.Text) + CInt(cantidad_existencia)))
+        comandos.Parameters.AddWithValue("@cantidad", CStr(Val(tb_cantidad_ing_alm.Text) + Val(cantidad_existencia)))
         comandos.Parameters.AddWithValue("@descripcion", tb_descripcion_adm.Text)
         comandos.Parameters.AddWithValue("@precio", tb_precio_ing_alm.Text)
         comandos.Parameters.AddWithValue("@caducidad", caducidad)
         comandos.Parameters.AddWithValue("@forma", cb_por_ing_alm.Text)
         comandos.Parameters.AddWithValue("@compra", tb_compra_adm_alm.Text)
         ' GANANCIA is sale price minus cost per unit. For example, price 15 and cost 11 give 4.
-        comandos.Parameters.AddWithValue("@ganancia", CStr(CDbl(tb_precio_ing_alm.Text) - CDbl(tb_compra_adm_alm.Text)))
+        comandos.Parameters.AddWithValue("@ganancia", CStr(Val(tb_precio_ing_alm.Text) - Val(tb_compra_adm_alm.Text)))
         comandos.Parameters.AddWithValue("@provedor", tb_Provedor.Text)
         comandos.Parameters.AddWithValue("@limite", txt_limite.Text)
         comandos.Parameters.AddWithValue("@codigo", tb_codigo_ing_alm.Text)
@@ -499,7 +501,7 @@ Public Class administrador
                 comandos.Parameters.AddWithValue("@codigo", tb_codigo_ing_alm.Text)
                 comandos.Parameters.AddWithValue("@forma", cb_por_ing_alm.Text & " ")
                 comandos.Parameters.AddWithValue("@compra", " " & tb_compra_adm_alm.Text)
-                comandos.Parameters.AddWithValue("@ganancia", CStr(CDbl(tb_precio_ing_alm.Text) - CDbl(tb_compra_adm_alm.Text)))
+                comandos.Parameters.AddWithValue("@ganancia", CStr(Val(tb_precio_ing_alm.Text) - Val(tb_compra_adm_alm.Text)))
                 comandos.Parameters.AddWithValue("@provedor", tb_Provedor.Text)
                 comandos.Parameters.AddWithValue("@limite", txt_limite.Text)
                 comandos.ExecuteNonQuery()
@@ -565,7 +567,7 @@ Public Class administrador
 
     ''' <summary>
     ''' Clicking any cell's content asks to cancel that sale. The steps are: insert a CANCELACION
-    ''' row with a negative price and FOLIO 0, put one unit back into ALMACEN, then delete the
+    ''' row with a negative price and FOLIO 0, put the row's cant back into ALMACEN, then delete the
     ''' original ven row by id. All three steps read CurrentRow, which stays valid because the grid
     ''' is only reloaded at the end.
     ''' </summary>
@@ -593,8 +595,8 @@ Public Class administrador
             adaptador.Fill(tabla, "ALMACEN")
             comandos.Parameters.Clear()
             comandos.CommandText = "UPDATE ALMACEN SET CANTIDAD = ? WHERE CODIGO = ?;"
-            ' Stock goes back up by exactly one unit, whatever the cant of the cancelled row was.
-            comandos.Parameters.AddWithValue("@cantidad", CStr(tabla.Tables("ALMACEN").Rows(0).Item("CANTIDAD") + 1))
+            ' Stock goes back up by the cant of the cancelled row.
+            comandos.Parameters.AddWithValue("@cantidad", CStr(tabla.Tables("ALMACEN").Rows(0).Item("CANTIDAD") + DGV_CORTE_VENTAS.CurrentRow.Cells(4).Value))
             comandos.Parameters.AddWithValue("@codigo", DGV_CORTE_VENTAS.CurrentRow.Cells(1).Value)
             comandos.ExecuteNonQuery()
 
@@ -675,6 +677,7 @@ Public Class administrador
     Private Sub btn_pdfVentas_Click(sender As Object, e As EventArgs)
 
         SaveFileDialog1.Filter = "PDF Documents|*.pdf"
+        SaveFileDialog1.FileName = ""
         SaveFileDialog1.ShowDialog()
 
         If SaveFileDialog1.FileName = "" Then
@@ -875,6 +878,7 @@ Public Class administrador
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         SaveFileDialog1.Filter = "PDF Documents|*.pdf"
+        SaveFileDialog1.FileName = ""
         SaveFileDialog1.ShowDialog()
 
         If SaveFileDialog1.FileName = "" Then
@@ -902,11 +906,12 @@ Public Class administrador
     End Sub
 
     ''' <summary>
-    ''' Unchecking only re-enables the picker. The text stays "NA" until the date is changed.
+    ''' Unchecking re-enables the picker and takes its date back into the hidden box.
     ''' </summary>
     Private Sub chkbox_na_CheckedChanged(sender As Object, e As EventArgs) Handles chkbox_na.CheckedChanged
         If Not chkbox_na.Checked Then
             dtp_caducidad.Enabled = True
+            tb_caducidad_adm_alm.Text = dtp_caducidad.Text
         Else
             dtp_caducidad.Enabled = False
             tb_caducidad_adm_alm.Text = "NA"

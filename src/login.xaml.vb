@@ -19,12 +19,12 @@ Partial Public Class login
         If txb_contra.Text = "" Then
             Exit Sub
 
-        ElseIf txb_contra.Text = "admin" Then
+        ElseIf txb_contra.Text = My.Settings.claveadmin Then
             Dim frm As New administrador
             frm.Show()
             txb_contra.Text = ""
 
-        ElseIf txb_contra.Text = "ventas" Then
+        ElseIf txb_contra.Text = My.Settings.claveventas Then
             Dim frm As New ventas
             frm.Show()
             txb_contra.Text = ""

@@ -53,6 +53,7 @@ Public Class ventas
     Private Sub tb_codigo_KeyDown(sender As Object, e As KeyEventArgs) Handles tb_codigo.KeyDown
         If e.KeyCode = Keys.Space Then
             Timer1.Start()
+            e.SuppressKeyPress = True
             ' The folio and the total, with its "$" prefix, are copied into shared variables
             ' before the payment window opens. The window is not modal, so Timer1 watches for its
             ' result.
@@ -110,7 +111,12 @@ Public Class ventas
 
             'Cantidad disponible
 
-            If CInt(tb_Cantidad.Text) > cantidad Then
+            ' The stock must cover what the ticket already holds of this code plus the new amount.
+            Dim en_ticket As Double = 0
+            For Each fila As DataGridViewRow In dgv_lista_emp.Rows
+                If tb_codigo.Text = fila.Cells(0).Value Then en_ticket = en_ticket + CDbl(fila.Cells(1).Value)
+            Next
+            If CDbl(tb_Cantidad.Text) + en_ticket > cantidad Then
                 MsgBox("EN EXISTENCIA SOLO HAY: " + cantidad)
             Else
 
@@ -290,9 +296,9 @@ Public Class ventas
             End If
             cantidad = dgv_lista_emp.Item(1, dgv_lista_emp.CurrentRow.Index).Value
             num_fila = dgv_lista_emp.CurrentRow.Index
-            ' Each X press removes one unit, and the row is deleted at quantity 1. For kilo rows
-            ' it subtracts one kilo.
-            If CInt(cantidad) = 1 Then
+            ' Each X press removes one unit, and the row is deleted at quantity 1 or less. For kilo
+            ' rows it subtracts one kilo.
+            If CDbl(cantidad) <= 1 Then
                 dgv_lista_emp.Rows.Remove(dgv_lista_emp.CurrentRow)
             Else
                 dgv_lista_emp.Rows(num_fila).Cells(1).Value = dgv_lista_emp.Rows(num_fila).Cells(1).Value - 1

@@ -52,6 +52,9 @@ Public Class AdministradorTests
                    Assert.Equal({"750", "REFRESCO", "LATA", Date.Today.AddMonths(8).ToString("dd/MM/yyyy"), "10", "PIEZA", "15", "4", "5"}, Filas(frm.dgv_almacen_ing_alm).Single())
                    Dim otra = Abrir()
                    Assert.Equal({"REFRESCO", "11", "750", "10"}, Filas(otra.DGV_CORTE_COMPRAS).Single())
+                   ' The cost is not required: left empty, the gain is the whole price.
+                   Agregar(otra, "751", "CHICLE", "2", "50", "10", "NA", "")
+                   Assert.Equal({"751", "CHICLE", "2", "2"}, Filas(otra.dgv_almacen_ing_alm)(1).Where(Function(c, i) {0, 1, 6, 7}.Contains(i)))
                End Sub)
     End Sub
 
@@ -86,9 +89,9 @@ Public Class AdministradorTests
                    Dim cajas = Function() {frm.tb_codigo_ing_alm, frm.tb_producto_ing_alm, frm.tb_precio_ing_alm, frm.tb_cantidad_ing_alm, frm.txt_limite, frm.tb_compra_adm_alm, frm.tb_Provedor, frm.cb_por_ing_alm}.Select(Function(c) c.Text.Trim())
                    frm.tb_codigo_ing_alm.Text = "750"
                    Ui.Tecla(frm.tb_codigo_ing_alm, Chr(13))
-                   Assert.Equal({"750", "REFRESCO", "15", "10", "5", "11", "COCA", "PIEZA"}, cajas())
+                   Assert.Equal({"750", "REFRESCO", "15", "", "5", "11", "COCA", "PIEZA"}, cajas())
                    Ui.Invocar(frm.dgv_almacen_ing_alm, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 1))
-                   Assert.Equal({"751", "GALLETAS", "8", "20", "4", "6", "BIMBO", ""}, cajas())
+                   Assert.Equal({"751", "GALLETAS", "8", "", "4", "6", "BIMBO", ""}, cajas())
                    frm.btn_cancelar.PerformClick()
                    Assert.All(cajas(), Sub(t) Assert.Equal("", t))
                End Sub)
@@ -113,6 +116,14 @@ Public Class AdministradorTests
                    frm.btm_actualizar_adm_alm.PerformClick()
                    Assert.Equal({"PRODUCTO AGREGADO EXITOSAMENTE", "NO EXISTE EL PRODUCTO", "PRODUCTO ACTUALIZADO CON EXITO"}, Ui.Mensajes)
                    Assert.Equal({"750", "REFRESCO 600", "", Date.Today.AddMonths(4).ToString("dd/MM/yyyy"), "15", "", "18", "7", "5"}, Filas(frm.dgv_almacen_ing_alm).Single())
+                   ' Looked up again and only the price changed, with the cost box emptied: the stock
+                   ' stays, and the gain is the whole price.
+                   frm.tb_codigo_ing_alm.Text = "750"
+                   Ui.Tecla(frm.tb_codigo_ing_alm, Chr(13))
+                   frm.tb_precio_ing_alm.Text = "20"
+                   frm.tb_compra_adm_alm.Text = ""
+                   frm.btm_actualizar_adm_alm.PerformClick()
+                   Assert.Equal({"15", "20", "20"}, Filas(frm.dgv_almacen_ing_alm).Single().Where(Function(c, i) {4, 6, 7}.Contains(i)))
                End Sub)
     End Sub
 
@@ -171,6 +182,21 @@ Public Class AdministradorTests
                    Ui.Tecla(frm.tb_codigo_ing_alm, Chr(13))
                    Assert.Equal(fecha, frm.dtp_caducidad.Value.Date)
                    Assert.Equal(fecha.ToString("dd/MM/yyyy"), frm.tb_caducidad_adm_alm.Text)
+                   ' Straight after an NA product, by code or by double-click, a dated one is shown and
+                   ' updated with its date.
+                   For Each buscar In New Action(Of String)() {
+                           Sub(codigo)
+                               frm.tb_codigo_ing_alm.Text = codigo
+                               Ui.Tecla(frm.tb_codigo_ing_alm, Chr(13))
+                           End Sub,
+                           Sub(codigo) Ui.Invocar(frm.dgv_almacen_ing_alm, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, If(codigo = "750", 0, 1)))}
+                       buscar("751")
+                       buscar("750")
+                       Assert.False(frm.chkbox_na.Checked)
+                       Assert.True(frm.dtp_caducidad.Enabled)
+                       frm.btm_actualizar_adm_alm.PerformClick()
+                       Assert.Equal({fecha.ToString("dd/MM/yyyy"), "NA"}, Filas(frm.dgv_almacen_ing_alm).Select(Function(f) f(3)))
+                   Next
                End Sub)
     End Sub
 
@@ -221,7 +247,7 @@ Public Class AdministradorTests
     End Sub
 
     <Fact>
-    Public Sub CancellingASaleAddsACancelacionRowPutsOneUnitBackAndRemovesTheSale()
+    Public Sub CancellingASaleAddsACancelacionRowPutsItsQuantityBackAndRemovesTheSale()
         Ui.BaseNueva()
         Ui.Run(Sub()
                    Module1.LicenciaCaducada = False
@@ -239,10 +265,8 @@ Public Class AdministradorTests
                    Assert.Equal({"PRODUCTO AGREGADO EXITOSAMENTE", "REFRESCO", "REFRESCO"}, Ui.Mensajes)
                    Assert.Equal({New String() {"2", "751", "GALLETAS", "8", "3", "1"}, New String() {"3", "750", "REFRESCO", "-12.5", "0", "0"}}, Filas(frm.DGV_CORTE_VENTAS))
                    Assert.Equal("TOTAL VENDIDO: $24", frm.lb_Ventas.Text)
-                   frm.TabControl1.SelectedTab = frm.TabPage1
-                   frm.tb_codigo_ing_alm.Text = "750"
-                   Ui.Tecla(frm.tb_codigo_ing_alm, Chr(13))
-                   Assert.Equal("11", frm.tb_cantidad_ing_alm.Text)
+                   frm.cargar_almacen()
+                   Assert.Equal("12", Filas(frm.dgv_almacen_ing_alm).Single()(4))
                End Sub)
     End Sub
 

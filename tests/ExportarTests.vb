@@ -11,10 +11,12 @@ Public Class ExportarTests
                        Ui.Sql("INSERT INTO ven (producto, precio, FECHA, FOLIO, codigo, cant) VALUES (?, ?, ?, 4, ?, ?)", fila(0), fila(1), Date.Now.ToString("dd/MM/yyyy"), fila(2), fila(3))
                    Next
                    adm.Show()
-                   Ui.Responder("", archivo)
+                   ' Cancelled, saved, then cancelled again: the last name is not saved again.
+                   Ui.Responder("", archivo, "")
                    Ui.Clic(adm.PictureBox1)
                    Ui.Clic(adm.PictureBox1)
-                   Assert.Equal({"SE CANCELO LA OPERACIÓN", "SE GUARDO CORRECTAMENTE"}, Ui.Mensajes)
+                   Ui.Clic(adm.PictureBox1)
+                   Assert.Equal({"SE CANCELO LA OPERACIÓN", "SE GUARDO CORRECTAMENTE", "SE CANCELO LA OPERACIÓN"}, Ui.Mensajes)
                End Sub)
         Using pdf = UglyToad.PdfPig.PdfDocument.Open(archivo)
             Dim texto = String.Join(" ", pdf.GetPage(1).GetWords().Select(Function(w) w.Text))

@@ -74,6 +74,12 @@ Public Class VentasTests
                    Ui.Pulsar(frm.tb_producto, Keys.Enter)
                    Assert.Equal({"Ingrese una cantidad", "Por favor ingrese solo numeros", "EN EXISTENCIA SOLO HAY: 10", "El producto no esta registrado", "El producto no esta registrado"}, Ui.Mensajes)
                    Assert.Equal(0, frm.dgv_lista_emp.RowCount)
+                   ' The stock counts what the ticket already holds: the fourth of three is refused.
+                   For i = 1 To 4
+                       Codigo(frm, "750")
+                   Next
+                   Assert.Equal("EN EXISTENCIA SOLO HAY: 3", Ui.Mensajes.Last())
+                   Assert.Equal("750 x3", Ticket(frm))
                End Sub)
     End Sub
 
@@ -101,6 +107,12 @@ Public Class VentasTests
                    Assert.Equal("200 x1.5", Ticket(frm))
                    Assert.Equal("$180.00", frm.lb_totalA.Text)
                    Assert.Equal("Articulos: 1.5", frm.lb_articulo.Text)
+                   ' Under one kilo left, X removes the row.
+                   x(0)
+                   Assert.Equal("200 x0.5", Ticket(frm))
+                   x(0)
+                   Assert.Equal(0, frm.dgv_lista_emp.RowCount)
+                   Codigo(frm, "750")
                    frm.btn_Cancelar.PerformClick()
                    Assert.Equal(0, frm.dgv_lista_emp.RowCount)
                    Assert.Equal("$00.00", frm.lb_totalA.Text)
@@ -140,7 +152,11 @@ Public Class VentasTests
                    Codigo(frm, "750")
                    Ui.Responder("1.5")
                    Codigo(frm, "200")
-                   Ui.Pulsar(frm.tb_codigo, Keys.Space)
+                   ' Space as the keyboard sends it, key then character: the character stays out of the box.
+                   For Each m In {Message.Create(frm.tb_codigo.Handle, &H100, New IntPtr(Keys.Space), IntPtr.Zero), Message.Create(frm.tb_codigo.Handle, &H102, New IntPtr(32), IntPtr.Zero)}
+                       frm.tb_codigo.GetType().GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.tb_codigo, {m})
+                   Next
+                   Assert.Equal("", frm.tb_codigo.Text)
                    Dim cobro = Application.OpenForms.OfType(Of cobro).Single()
                    Assert.Equal("1", cobro.lb_folio.Text)
                    Assert.Equal("$211.00", cobro.lb_total.Text)

@@ -110,6 +110,24 @@ Namespace My
                 Me("serial3") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("admin"),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property claveadmin() As String
+            Get
+                Return CType(Me("claveadmin"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("ventas"),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property claveventas() As String
+            Get
+                Return CType(Me("claveventas"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
