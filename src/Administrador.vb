@@ -30,7 +30,7 @@ Public Class administrador
 
         Timer1.Start()
 
-        lb_Fecha.Text = UCase(Date.Now.ToString("dd/MM/yyyy"))
+        lb_Fecha.Text = Date.Now.ToString("dd/MM/yyyy")
 
         cargar_almacen()
         cargar_ventas(lb_Fecha.Text)
@@ -98,10 +98,7 @@ Public Class administrador
             adaptador.Fill(tabla, "ALMACEN")
             conexion.Close()
 
-            Dim cantidad_existe As Byte
-            cantidad_existe = tabla.Tables("ALMACEN").Rows.Count
-
-            If cantidad_existe <> 0 Then
+            If tabla.Tables("ALMACEN").Rows.Count <> 0 Then
                 tb_codigo_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("CODIGO")
                 tb_precio_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("PRECIO")
                 tb_producto_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("PRODUCTO")
@@ -135,9 +132,7 @@ Public Class administrador
     ''' </summary>
     Sub cargar_almacen()
         Dim tabla As New DataSet
-        Dim adaptador As New OleDbDataAdapter
-
-        adaptador = New OleDbDataAdapter("SELECT CODIGO, PRODUCTO, DESCRIPCION, CADUCIDAD, CANTIDAD, FORMA, PRECIO, GANANCIA, LIMITE FROM ALMACEN", conexion)
+        Dim adaptador As New OleDbDataAdapter("SELECT CODIGO, PRODUCTO, DESCRIPCION, CADUCIDAD, CANTIDAD, FORMA, PRECIO, GANANCIA, LIMITE FROM ALMACEN", conexion)
 
         adaptador.Fill(tabla)
         dgv_almacen_ing_alm.DataSource = tabla.Tables(0)
@@ -150,9 +145,7 @@ Public Class administrador
     ''' </summary>
     Sub semaforo_inventario()
         Dim tabla As New DataSet
-        Dim adaptador As New OleDbDataAdapter
-
-        adaptador = New OleDbDataAdapter("SELECT CODIGO, PRODUCTO, DESCRIPCION, CADUCIDAD, CANTIDAD, FORMA, PRECIO, GANANCIA, LIMITE FROM ALMACEN", conexion)
+        Dim adaptador As New OleDbDataAdapter("SELECT CODIGO, PRODUCTO, DESCRIPCION, CADUCIDAD, CANTIDAD, FORMA, PRECIO, GANANCIA, LIMITE FROM ALMACEN", conexion)
 
         adaptador.Fill(tabla)
         dgv_almacen_ing_alm.DataSource = tabla.Tables(0)
@@ -181,19 +174,16 @@ Public Class administrador
     ''' </summary>
     Sub semaforo_caducidad()
         Dim tabla As New DataSet
-        Dim adaptador As New OleDbDataAdapter
-
-        adaptador = New OleDbDataAdapter("SELECT CODIGO, PRODUCTO, DESCRIPCION, CADUCIDAD, CANTIDAD, FORMA, PRECIO, GANANCIA, LIMITE FROM ALMACEN", conexion)
+        Dim adaptador As New OleDbDataAdapter("SELECT CODIGO, PRODUCTO, DESCRIPCION, CADUCIDAD, CANTIDAD, FORMA, PRECIO, GANANCIA, LIMITE FROM ALMACEN", conexion)
 
         adaptador.Fill(tabla)
         dgv_almacen_ing_alm.DataSource = tabla.Tables(0)
 
         Dim fecha As DateTime
-        Dim inventario As Date
         Dim fechaintervalo As Long
         ' Round-trips today's date through dd/MM/yyyy text, so the current culture must read that
         ' order.
-        Dim fechainicio As Date = UCase(Date.Now.ToString("dd/MM/yyyy"))
+        Dim fechainicio As Date = Date.Now.ToString("dd/MM/yyyy")
         ' This local hides the class field of the same name; the field is not touched here.
         Dim caducidad As String
 
@@ -204,10 +194,9 @@ Public Class administrador
                 dgv_almacen_ing_alm.Rows(i).DefaultCellStyle.BackColor = Color.LightSkyBlue
             Else
                 fecha = caducidad
-                inventario = fecha
                 ' DateDiff with Month counts calendar-month boundaries crossed, not whole months.
                 ' From the last day of one month to the first of the next counts as 1.
-                fechaintervalo = DateDiff(DateInterval.Month, fechainicio, inventario)
+                fechaintervalo = DateDiff(DateInterval.Month, fechainicio, fecha)
 
                 ' Bands are: 12 or more months GreenYellow, 6 to 11 Yellow, 3 to 5 Orange, and
                 ' under 3 Red. Red includes already expired items, whose difference is negative.
@@ -240,7 +229,7 @@ Public Class administrador
         End If
 
         ' Enter is swallowed and turned into Tab, which moves the focus to the next field.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
             SendKeys.Send("{TAB}")
         End If
@@ -253,9 +242,7 @@ Public Class administrador
     Sub cargar_ventas(fecha As String)
 
         Dim tabla As New DataSet
-        Dim adaptador As New OleDbDataAdapter
-
-        adaptador = New OleDbDataAdapter("SELECT id, codigo, producto ,precio, cant ,FOLIO FROM ven where FECHA = ?", conexion)
+        Dim adaptador As New OleDbDataAdapter("SELECT id, codigo, producto ,precio, cant ,FOLIO FROM ven where FECHA = ?", conexion)
         adaptador.SelectCommand.Parameters.AddWithValue("@fecha", fecha)
 
         adaptador.Fill(tabla)
@@ -266,10 +253,8 @@ Public Class administrador
     Sub cargar_compras(fecha As String)
 
         Dim tabla As New DataSet
-        Dim adaptador As New OleDbDataAdapter
-
         ' Here PRECIO is the purchase cost, since the add path stores the cost in it.
-        adaptador = New OleDbDataAdapter("SELECT PRODUCTO, PRECIO, CODIGO, CANTCOMPRA FROM COMPRAS where FECHA = ?", conexion)
+        Dim adaptador As New OleDbDataAdapter("SELECT PRODUCTO, PRECIO, CODIGO, CANTCOMPRA FROM COMPRAS where FECHA = ?", conexion)
         adaptador.SelectCommand.Parameters.AddWithValue("@fecha", fecha)
 
         adaptador.Fill(tabla)
@@ -286,9 +271,7 @@ Public Class administrador
         conexion.Open()
         Dim dt As New DataTable
 
-        Dim adaptador As New OleDbDataAdapter
-
-        adaptador = New OleDbDataAdapter("SELECT DISTINCT PROVEDOR FROM ALMACEN", conexion)
+        Dim adaptador As New OleDbDataAdapter("SELECT DISTINCT PROVEDOR FROM ALMACEN", conexion)
         adaptador.Fill(dt)
         cb_Provedor.DataSource = dt
         cb_Provedor.DisplayMember = "PROVEDOR"
@@ -368,10 +351,7 @@ Public Class administrador
         adaptador.Fill(tabla, "ALMACEN")
         conexion.Close()
 
-        Dim cantidad_existe As Byte
-        cantidad_existe = tabla.Tables("ALMACEN").Rows.Count
-
-        If cantidad_existe <> 0 Then
+        If tabla.Tables("ALMACEN").Rows.Count <> 0 Then
             tb_precio_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("PRECIO")
             tb_producto_ing_alm.Text = tabla.Tables("ALMACEN").Rows(0).Item("PRODUCTO")
             tb_descripcion_adm.Text = tabla.Tables("ALMACEN").Rows(0).Item("DESCRIPCION")
@@ -542,9 +522,8 @@ Public Class administrador
         Dim respuesta As Integer
         respuesta = MsgBox("¿ESTA SEGURO DE ELIMINAR EL PRODUCTO", MsgBoxStyle.YesNo, "ABARROTES")
 
-        ' 6 is the value MsgBox returns for Yes. The delete leaves the ven and COMPRAS history
-        ' untouched.
-        If respuesta = 6 Then
+        ' The delete leaves the ven and COMPRAS history untouched.
+        If respuesta = MsgBoxResult.Yes Then
 
             conexion.Open()
             comandos.Connection = conexion
@@ -620,9 +599,7 @@ Public Class administrador
     Private Sub cb_Provedor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cb_Provedor.SelectedIndexChanged
 
         Dim tabla As New DataSet
-        Dim adaptador As New OleDbDataAdapter
-
-        adaptador = New OleDbDataAdapter("SELECT CODIGO, PRODUCTO, DESCRIPCION, CADUCIDAD, CANTIDAD, FORMA, PRECIO, GANANCIA FROM ALMACEN WHERE PROVEDOR = ?", conexion)
+        Dim adaptador As New OleDbDataAdapter("SELECT CODIGO, PRODUCTO, DESCRIPCION, CADUCIDAD, CANTIDAD, FORMA, PRECIO, GANANCIA FROM ALMACEN WHERE PROVEDOR = ?", conexion)
         adaptador.SelectCommand.Parameters.AddWithValue("@provedor", cb_Provedor.Text)
         adaptador.Fill(tabla)
         dgv_Provedores.DataSource = tabla.Tables(0)
@@ -696,34 +673,34 @@ Public Class administrador
 
         Dim dt As New DataTable("MyDataTable")
 
-        Dim idCol As New DataColumn(DGV_CORTE_VENTAS.Columns(0).HeaderText.ToString(), GetType(String))
+        Dim idCol As New DataColumn(DGV_CORTE_VENTAS.Columns(0).HeaderText, GetType(String))
         dt.Columns.Add(idCol)
 
-        Dim name As New DataColumn(DGV_CORTE_VENTAS.Columns(1).HeaderText.ToString(), GetType(String))
-        dt.Columns.Add(name)
+        Dim codigo As New DataColumn(DGV_CORTE_VENTAS.Columns(1).HeaderText, GetType(String))
+        dt.Columns.Add(codigo)
 
-        Dim addr As New DataColumn(DGV_CORTE_VENTAS.Columns(2).HeaderText.ToString(), GetType(String))
-        dt.Columns.Add(addr)
+        Dim producto As New DataColumn(DGV_CORTE_VENTAS.Columns(2).HeaderText, GetType(String))
+        dt.Columns.Add(producto)
 
-        Dim precio As New DataColumn(DGV_CORTE_VENTAS.Columns(3).HeaderText.ToString(), GetType(String))
+        Dim precio As New DataColumn(DGV_CORTE_VENTAS.Columns(3).HeaderText, GetType(String))
         dt.Columns.Add(precio)
 
-        Dim cant As New DataColumn(DGV_CORTE_VENTAS.Columns(4).HeaderText.ToString(), GetType(String))
+        Dim cant As New DataColumn(DGV_CORTE_VENTAS.Columns(4).HeaderText, GetType(String))
         dt.Columns.Add(cant)
 
-        Dim folio As New DataColumn(DGV_CORTE_VENTAS.Columns(5).HeaderText.ToString(), GetType(String))
+        Dim folio As New DataColumn(DGV_CORTE_VENTAS.Columns(5).HeaderText, GetType(String))
         dt.Columns.Add(folio)
 
         Dim row As DataRow
 
         For i As Integer = 0 To DGV_CORTE_VENTAS.Rows.Count - 1
             row = dt.NewRow()
-            row(DGV_CORTE_VENTAS.Columns(0).HeaderText.ToString()) = DGV_CORTE_VENTAS.Rows(i).Cells(0).Value.ToString()
-            row(DGV_CORTE_VENTAS.Columns(1).HeaderText.ToString()) = DGV_CORTE_VENTAS.Rows(i).Cells(1).Value.ToString()
-            row(DGV_CORTE_VENTAS.Columns(2).HeaderText.ToString()) = DGV_CORTE_VENTAS.Rows(i).Cells(2).Value.ToString()
-            row(DGV_CORTE_VENTAS.Columns(3).HeaderText.ToString()) = DGV_CORTE_VENTAS.Rows(i).Cells(3).Value.ToString()
-            row(DGV_CORTE_VENTAS.Columns(4).HeaderText.ToString()) = DGV_CORTE_VENTAS.Rows(i).Cells(4).Value.ToString()
-            row(DGV_CORTE_VENTAS.Columns(5).HeaderText.ToString()) = DGV_CORTE_VENTAS.Rows(i).Cells(5).Value.ToString()
+            row(DGV_CORTE_VENTAS.Columns(0).HeaderText) = DGV_CORTE_VENTAS.Rows(i).Cells(0).Value.ToString()
+            row(DGV_CORTE_VENTAS.Columns(1).HeaderText) = DGV_CORTE_VENTAS.Rows(i).Cells(1).Value.ToString()
+            row(DGV_CORTE_VENTAS.Columns(2).HeaderText) = DGV_CORTE_VENTAS.Rows(i).Cells(2).Value.ToString()
+            row(DGV_CORTE_VENTAS.Columns(3).HeaderText) = DGV_CORTE_VENTAS.Rows(i).Cells(3).Value.ToString()
+            row(DGV_CORTE_VENTAS.Columns(4).HeaderText) = DGV_CORTE_VENTAS.Rows(i).Cells(4).Value.ToString()
+            row(DGV_CORTE_VENTAS.Columns(5).HeaderText) = DGV_CORTE_VENTAS.Rows(i).Cells(5).Value.ToString()
             dt.Rows.Add(row)
 
         Next
@@ -739,21 +716,17 @@ Public Class administrador
     ''' </summary>
     Private Sub ExportDataToPDFTable()
 
-        Dim paragraph As New Paragraph()
         Dim doc As Document = New Document(PageSize.A4, 40, 40, 40, 10)
-        Dim writer As PdfWriter = PdfWriter.GetInstance(doc, New FileStream(SaveFileDialog1.FileName, FileMode.Create))
+        PdfWriter.GetInstance(doc, New FileStream(SaveFileDialog1.FileName, FileMode.Create))
 
         doc.Open()
 
-        Dim title As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 12.0F, iTextSharp.text.Font.BOLD Or iTextSharp.text.Font.ITALIC Or iTextSharp.text.Font.UNDERLINE, iTextSharp.text.BaseColor.RED)
-        Dim font8 As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 12.0F, iTextSharp.text.Font.BOLD, iTextSharp.text.BaseColor.BLACK)
-        Dim font7 As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 12.0F, iTextSharp.text.Font.NORMAL, iTextSharp.text.BaseColor.BLACK)
-
-        Dim phrase As New Phrase()
+        Dim fuente_negrita As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 12.0F, iTextSharp.text.Font.BOLD, iTextSharp.text.BaseColor.BLACK)
+        Dim fuente_normal As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 12.0F, iTextSharp.text.Font.NORMAL, iTextSharp.text.BaseColor.BLACK)
 
         ' The heading uses lb_Fecha and lb_Ventas. After picking a date in the calendar, the rows
         ' belong to that day while the FECHA line still shows the load day.
-        phrase = New Phrase(New Chunk("CORTE DE CAJA " & vbNewLine & "FECHA: " & Me.lb_Fecha.Text & vbNewLine & lb_Ventas.Text, font7))
+        Dim phrase As New Phrase(New Chunk("CORTE DE CAJA " & vbNewLine & "FECHA: " & Me.lb_Fecha.Text & vbNewLine & lb_Ventas.Text, fuente_normal))
 
         doc.Add(phrase)
 
@@ -770,28 +743,28 @@ Public Class administrador
 
         Dim Celda As PdfPCell = Nothing
 
-        Celda = New PdfPCell(New Phrase(New Chunk("ID", font8)))
+        Celda = New PdfPCell(New Phrase(New Chunk("ID", fuente_negrita)))
         ' In iTextSharp, 1 is centred and 0 is left.
         Celda.HorizontalAlignment = 1
         table.AddCell(Celda)
 
-        Celda = New PdfPCell(New Phrase(New Chunk("CODIGO", font8)))
+        Celda = New PdfPCell(New Phrase(New Chunk("CODIGO", fuente_negrita)))
         Celda.HorizontalAlignment = 1
         table.AddCell(Celda)
 
-        Celda = New PdfPCell(New Phrase(New Chunk("PRODUCTO", font8)))
+        Celda = New PdfPCell(New Phrase(New Chunk("PRODUCTO", fuente_negrita)))
         Celda.HorizontalAlignment = 1
         table.AddCell(Celda)
 
-        Celda = New PdfPCell(New Phrase(New Chunk("PRECIO", font8)))
+        Celda = New PdfPCell(New Phrase(New Chunk("PRECIO", fuente_negrita)))
         Celda.HorizontalAlignment = 1
         table.AddCell(Celda)
 
-        Celda = New PdfPCell(New Phrase(New Chunk("CANT.", font8)))
+        Celda = New PdfPCell(New Phrase(New Chunk("CANT.", fuente_negrita)))
         Celda.HorizontalAlignment = 1
         table.AddCell(Celda)
 
-        Celda = New PdfPCell(New Phrase(New Chunk("FOLIO", font8)))
+        Celda = New PdfPCell(New Phrase(New Chunk("FOLIO", fuente_negrita)))
         Celda.HorizontalAlignment = 1
         table.AddCell(Celda)
 
@@ -800,7 +773,7 @@ Public Class administrador
         If dt IsNot Nothing Then
             For i As Integer = 0 To dt.Rows.Count - 1
                 For j As Integer = 0 To dt.Columns.Count - 1
-                    Celda = New PdfPCell(New Phrase(dt.Rows(i)(j).ToString(), font7))
+                    Celda = New PdfPCell(New Phrase(dt.Rows(i)(j).ToString(), fuente_normal))
                     If j = 0 Or j = 1 Then
                         Celda.HorizontalAlignment = 0
                     Else
@@ -835,7 +808,7 @@ Public Class administrador
             MsgBox("INGRESAR NUMEROS UNICAMENTE", MsgBoxStyle.Exclamation)
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
             SendKeys.Send("{TAB}")
         End If
@@ -854,7 +827,7 @@ Public Class administrador
             MsgBox("INGRESAR NUMEROS UNICAMENTE", MsgBoxStyle.Exclamation, "ABARROTES")
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
             SendKeys.Send("{TAB}")
         End If
@@ -870,7 +843,7 @@ Public Class administrador
             MsgBox("INGRESAR NUMEROS UNICAMENTE", MsgBoxStyle.Exclamation, "ABARROTES")
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
             SendKeys.Send("{TAB}")
         End If

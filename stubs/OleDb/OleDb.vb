@@ -121,9 +121,6 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
         Public ReadOnly Property SelectCommand As OleDbCommand
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(selectCommandText As String, selectConnection As OleDbConnection)
             SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
         End Sub

@@ -8,7 +8,6 @@ Namespace iTextSharp.text
     End Interface
 
     Public Class BaseColor
-        Public Shared ReadOnly RED As New BaseColor(255, 0, 0)
         Public Shared ReadOnly BLACK As New BaseColor(0, 0, 0)
         Friend ReadOnly R, G, B As Byte
         Public Sub New(red As Integer, green As Integer, blue As Integer)
@@ -22,15 +21,13 @@ Namespace iTextSharp.text
         End Enum
         Public Const NORMAL As Integer = 0
         Public Const BOLD As Integer = 1
-        Public Const ITALIC As Integer = 2
-        Public Const UNDERLINE As Integer = 4
         Friend ReadOnly Size As Single, Style As Integer, Color As BaseColor
         Public Sub New(family As FontFamily, size As Single, style As Integer, color As BaseColor)
             Me.Size = size : Me.Style = style : Me.Color = color
         End Sub
-        ''' <summary>Times is the only family called; BOLD and ITALIC pick its face.</summary>
+        ''' <summary>Times is the only family called; BOLD picks its face.</summary>
         Friend Function Standard14() As Standard14Font
-            Return {Standard14Font.TimesRoman, Standard14Font.TimesBold, Standard14Font.TimesItalic, Standard14Font.TimesBoldItalic}(Style And 3)
+            Return If((Style And BOLD) <> 0, Standard14Font.TimesBold, Standard14Font.TimesRoman)
         End Function
     End Class
 
@@ -44,9 +41,7 @@ Namespace iTextSharp.text
     ''' <summary>Holds the one chunk it is given; added to a document it starts at the left margin.</summary>
     Public Class Phrase
         Implements IElement
-        Friend Chunk As Chunk
-        Public Sub New()
-        End Sub
+        Friend ReadOnly Chunk As Chunk
         Public Sub New(chunk As Chunk)
             Me.Chunk = chunk
         End Sub
@@ -58,15 +53,10 @@ Namespace iTextSharp.text
             Return Chunk.Font.Size * 1.5F
         End Function
         Private Sub Layout(doc As Document) Implements IElement.Layout
-            If Chunk Is Nothing Then Return
             Dim lines = doc.Wrap(Chunk, doc.Right - doc.Left)
             doc.DrawLines(lines, Chunk.Font, Leading(), doc.Left, doc.Right - doc.Left, doc.Y, 0)
             doc.Y -= lines.Count * Leading()
         End Sub
-    End Class
-
-    Public Class Paragraph
-        Inherits Phrase
     End Class
 
     Public Class Rectangle
@@ -159,16 +149,12 @@ Namespace iTextSharp.text
         ''' (0 left, 1 centre, 2 right) within the width.</summary>
         Friend Sub DrawLines(lines As List(Of String), font As Font, leading As Single, x As Double, width As Double, top As Double, alignment As Integer)
             Page.SetTextAndFillColor(font.Color.R, font.Color.G, font.Color.B)
-            Page.SetStrokeColor(font.Color.R, font.Color.G, font.Color.B)
             For Each line In lines
                 top -= leading
                 Dim w = TextWidth(line, font)
                 ' The baseline sits so that capitals are about centred in the line.
                 Dim start As New PdfPoint(x + (width - w) * alignment / 2, top + font.Size * 0.4)
                 Page.AddText(line, font.Size, start, PdfFont(font))
-                If (font.Style And Font.UNDERLINE) <> 0 Then
-                    Page.DrawLine(start.Translate(0, -font.Size / 8), start.Translate(w, -font.Size / 8), font.Size / 15)
-                End If
             Next
             Page.ResetColor()
         End Sub
