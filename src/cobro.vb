@@ -30,7 +30,7 @@ Public Class cobro
     End Sub
 
     Private Sub tb_pago_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tb_pago.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
             cobrar()
         End If

@@ -111,7 +111,7 @@ Partial Public Class login
     End Sub
 
     Private Sub txb_contra_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txb_contra.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             buscar_usuario(txb_contra.Text)
 
         End If

@@ -8,7 +8,7 @@ Public Class ventas
         Timer2.Start()
         ' The expiry label shows the stored setting as it is.
         LBL_FIN.Text = My.Settings.prueba
-        lb_hora_emp.Text = UCase(DateTime.Now.ToString("dd/MM/yyyy"))
+        lb_hora_emp.Text = DateTime.Now.ToString("dd/MM/yyyy")
         cargar_folio()
         tb_codigo.Select()
         tb_codigo.Focus()
@@ -177,8 +177,8 @@ Public Class ventas
 
             Next
             ' Both total displays use the same "0.00" format with a "$" prefix.
-            lb_total.Text = "$" + Convert.ToString(Format(suma, "#########0.00"))
-            lb_totalA.Text = "$" + Convert.ToString(Format(suma, "#########0.00"))
+            lb_total.Text = "$" + Format(suma, "#########0.00")
+            lb_totalA.Text = "$" + Format(suma, "#########0.00")
         End If
     End Sub
 
