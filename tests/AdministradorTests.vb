@@ -1,4 +1,4 @@
-' ADMINISTRADOR's jobs (JOBS.md 5 to 13 and 15): the ALMACEN, CORTE and PROVEDORES tabs, driven
+' ADMINISTRADOR: the ALMACEN, CORTE and PROVEDORES tabs, driven
 ' as a user drives them.
 Public Class AdministradorTests
     Private Shared ReadOnly Hoy As String = Date.Today.ToString("dd/MM/yyyy")
